@@ -1,0 +1,170 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Because these fields are declared WithEvents, assigning a different control to one of them
+    ''' moves every Handles-clause handler onto the new object, and setting one to Nothing silently
+    ''' unhooks them. Renaming a field also breaks every Handles clause that names it.
+    ''' </summary>
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents Acerca As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' A Windows Forms Timer raises Tick on the UI thread, so its handler may update controls
+    ''' directly but blocks the form while it runs.
+    ''' </summary>
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents NFI As System.Windows.Forms.NotifyIcon
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents estado As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents SobreMíToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebDelAutorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents modoglobo As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents supervicencia As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chungo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Palabrasdificiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cargando As System.Windows.Forms.PictureBox
+    Friend WithEvents verbos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents regulares As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents propios As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColaboraConElProyectoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Compuestos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents modoturbo As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vivienda As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Salud As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents ira As System.Windows.Forms.Button
+    Friend WithEvents ocultaringles As System.Windows.Forms.CheckBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents TRestante As System.Windows.Forms.Label
+    ''' <summary>
+    ''' This second timer also ticks on the UI thread. If both timers drive the same display fields,
+    ''' their Tick handlers never run at the same moment, but they may interleave between ticks.
+    ''' </summary>
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Tminrestante As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SegundaOracion As System.Windows.Forms.CheckBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SiguienteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PronunciarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SalidaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AcercToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TrucosYConsideracionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditarModoActualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents BuscadorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HistorialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UtilidadesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EscucharRadioEnInglésToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EnviaTusFicherosDePalabrasToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' These threads run off the UI thread, so any code on them must not read or write the form's
+    ''' controls directly. Such calls must be marshalled back through Invoke or BeginInvoke, or
+    ''' Windows Forms may throw or corrupt control state.
+    ''' </summary>
+    Dim trd As System.Threading.Thread
+    Dim pcast As System.Threading.Thread
+    ''' <summary>
+    ''' Visual Basic array bounds are inclusive, so this holds 21 entries, indexes 0 through 20;
+    ''' index 21 throws IndexOutOfRangeException.
+    ''' </summary>
+    Dim direccionweb(0 To 20) As String
+    Dim archivo As String
+    Dim frase As String
+    ''' <summary>
+    ''' Three entries, indexes 0 through 2.
+    ''' </summary>
+    Dim phrase(0 To 2) As String
+    ''' <summary>
+    ''' Both names share the Integer type and start at 0; Dim at class level makes them Private to
+    ''' the form.
+    ''' </summary>
+    Dim arranque, total As Integer
+    Dim gestado As String
+    Dim lineastotales, elementoActual, ElementosTotales As Integer
+    ''' <summary>
+    ''' Class-level String fields start as Nothing, not as an empty string. Comparisons with = treat
+    ''' Nothing like an empty string, but calling a member such as Length or Trim on it throws
+    ''' NullReferenceException until a value is assigned.
+    ''' </summary>
+    Dim Tanterior, Tanterioreningles As String
+    Dim Textoparaelclick As String
+
+    ''' <summary>
+    ''' The WithEvents fields start as Nothing, so any code added to this constructor that touches a
+    ''' control must come after InitializeComponent.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' The Finally guarantees the base Dispose still runs if disposing the component container
+        ' throws, so the window handle is released either way.
+        Try
+            ' When disposing is False the call comes from the finalizer, and other managed objects
+            ' may already be finalized, so components are only touched on an explicit Dispose. The
+            ' container can also be Nothing when no component was ever registered in it.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' The base Form releases its window handle and child controls here, so no control on
+            ' this form should be used after this point.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
