@@ -36,7 +36,7 @@ Public Class Completa
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Friend Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         If Form1.Timer1.Enabled = True Then
             Form1.Timer1.Enabled = False

@@ -22,16 +22,16 @@ Partial Public Class Form1
         If archivo <> "PalabrasPersonales.txt" Then
             Try
                 'VACIAMOS BACKUP DE SEGURIDAD
-                If System.IO.File.Exists(Application.StartupPath & "\FRemember_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\FRemember_b.txt")
-                If System.IO.File.Exists(Application.StartupPath & "\FRegulares_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\FRegulares_b.txt")
-                If System.IO.File.Exists(Application.StartupPath & "\FVerbos_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\FVerbos_b.txt")
+                If System.IO.File.Exists(Application.StartupPath & "\Fremember_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\Fremember_b.txt")
+                If System.IO.File.Exists(Application.StartupPath & "\Fregulares_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\Fregulares_b.txt")
+                If System.IO.File.Exists(Application.StartupPath & "\Fverbos_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\Fverbos_b.txt")
                 If System.IO.File.Exists(Application.StartupPath & "\Fintro_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\Fintro_b.txt")
                 If System.IO.File.Exists(Application.StartupPath & "\Fcompuestos_b.txt") Then System.IO.File.Delete(Application.StartupPath & "\Fcompuestos_b.txt")
 
                 'HACER YA EL BACKUP DE SEGURIDAD
-                System.IO.File.Copy(Application.StartupPath & "\FRemember.txt", Application.StartupPath & "\FRemember_b.txt")
-                System.IO.File.Copy(Application.StartupPath & "\FRegulares.txt", Application.StartupPath & "\FRegulares_b.txt")
-                System.IO.File.Copy(Application.StartupPath & "\FVerbos.txt", Application.StartupPath & "\FVerbos_b.txt")
+                System.IO.File.Copy(Application.StartupPath & "\Fremember.txt", Application.StartupPath & "\Fremember_b.txt")
+                System.IO.File.Copy(Application.StartupPath & "\Fregulares.txt", Application.StartupPath & "\Fregulares_b.txt")
+                System.IO.File.Copy(Application.StartupPath & "\Fverbos.txt", Application.StartupPath & "\Fverbos_b.txt")
                 System.IO.File.Copy(Application.StartupPath & "\Fintro.txt", Application.StartupPath & "\Fintro_b.txt")
                 System.IO.File.Copy(Application.StartupPath & "\Fcompuestos.txt", Application.StartupPath & "\Fcompuestos_b.txt")
 

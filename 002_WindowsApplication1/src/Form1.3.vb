@@ -67,9 +67,7 @@ Partial Public Class Form1
                     System.IO.File.Copy(Application.StartupPath & "\Fpalabras_b.txt", Application.StartupPath & "\Fpalabras.txt")
 
                 End If
-                If Not System.IO.File.Exists(Application.StartupPath & "\FCompuestos.txt") Then
-                    ' Windows paths are case-insensitive, so "FCompuestos" and "Fcompuestos" name
-                    ' the same file.
+                If Not System.IO.File.Exists(Application.StartupPath & "\Fcompuestos.txt") Then
                     System.IO.File.Copy(Application.StartupPath & "\Fcompuestos_b.txt", Application.StartupPath & "\Fcompuestos.txt")
 
                 End If
@@ -84,7 +82,6 @@ Partial Public Class Form1
             Dim arranqueiniciosesion As String
             ' An empty result is treated as not registered to run at Windows startup.
             arranqueiniciosesion = comprobarEnInicio("Remember")
-            TRestante.Text = ""
             NFI.Text = "RememberMe Inglés"
             If arranqueiniciosesion = "" Then
                 Iniciarenwindows.Text = "Ejecutar al  iniciar Windows /desactivado"
@@ -114,7 +111,7 @@ Partial Public Class Form1
             If Not System.IO.File.Exists(Application.StartupPath & "\Fpalabras.txt") Then
                 System.IO.File.Copy(Application.StartupPath & "\Fpalabras_b.txt", Application.StartupPath & "\Fpalabras.txt")
             End If
-            If Not System.IO.File.Exists(Application.StartupPath & "\FCompuestos.txt") Then
+            If Not System.IO.File.Exists(Application.StartupPath & "\Fcompuestos.txt") Then
                 System.IO.File.Copy(Application.StartupPath & "\Fcompuestos_b.txt", Application.StartupPath & "\Fcompuestos.txt")
             End If
             If Not System.IO.File.Exists(Application.StartupPath & "\Expresiones.txt") Then
@@ -162,7 +159,7 @@ Partial Public Class Form1
     ''' next item in order or at random, then updates the main, floating, full-screen and mini
     ''' views, the history, the balloon and speech. Any failure sets the read-error status.
     ''' </summary>
-    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim lineasleidas As Integer
         Dim elementos As Integer
         lineasleidas = 0
@@ -382,7 +379,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Try
             MsgBox("Esta acción actualizará el modo seleccionado actualmente." + vbNewLine + "Recuerda cambiar de modo y pulsar actualizar.", MsgBoxStyle.Exclamation)
             cargando.Visible = True
@@ -392,7 +389,10 @@ Partial Public Class Form1
             Dim ubicaciondriver As String
             Dim vercion As String = My.Application.Info.Version.ToString()
             estado.Text = "Buscando actualizaciones de frases..."
-            ubicaciondriver = "http://www.autor.example/rememberme/" + archivo
+            ' The author's server, unless the setting ACTUALIZAR_URL names another base address.
+            ubicaciondriver = "http://www.autor.example/rememberme/"
+            If Environ("ACTUALIZAR_URL") <> "" Then ubicaciondriver = Environ("ACTUALIZAR_URL")
+            ubicaciondriver = ubicaciondriver + archivo
             If My.Computer.Network.IsAvailable Then
                 ' Only the exact result "OK" counts as success. Any other result shows the
                 ' administrator hint.
@@ -479,17 +479,17 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub SobreMíToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SobreMíToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreMíToolStripMenuItem.Click
 
 
         System.Diagnostics.Process.Start("http://www.autor.example/blog/software-para-aprender-frases-en-ingles-nuevo-metodo")
     End Sub
 
-    Private Sub WebDelAutorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WebDelAutorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebDelAutorToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.autor.example")
     End Sub
 
-    Private Sub supervicencia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub supervicencia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles supervicencia.Click
         Try
             ' Only one category stays checked, and the rest are cleared so the menu matches
             ' archivo.
@@ -537,7 +537,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub chungo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chungo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chungo.Click
         Try
             elementoActual = 1
             Animales.Checked = False
@@ -587,17 +587,17 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim traducirgoogle As String
         traducirgoogle = "http://translate.google.es/?hl=es&tab=TT#auto/es/" & eningles
         System.Diagnostics.Process.Start(traducirgoogle)
     End Sub
 
-    Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseEnter
         estado.Text = "Traduce lo que escribes en el área superior directamente en google."
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' Exceptions are swallowed so the timer keeps firing on later ticks.
             Call Button1_Click(sender, New System.EventArgs())
@@ -623,5 +623,354 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Speaks the English half of the current term on a background thread.
+    ''' </summary>
+    Public Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        trd = New Threading.Thread(AddressOf Paraingles)
+        trd.IsBackground = True
+        trd.Start()
+    End Sub
 
+    Private Sub Paraingles()
+        Pronunciar(eningles)
+    End Sub
+
+    Private Sub Paracastellano()
+        Pronunciar(encastellano)
+    End Sub
+
+    ''' <summary>
+    ''' Inverted speech: the Spanish half first, then the English one.
+    ''' </summary>
+    Private Sub ThreadTask3()
+        Pronunciar(encastellano)
+        Pronunciar(eningles)
+    End Sub
+
+    Private Sub Pronunciar(ByVal texto As String)
+        Try
+            Dim objVoice As Object
+            objVoice = CreateObject("SAPI.spvoice")
+            objVoice.Speak(texto)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Counts the lines of the current list, the end of the sequential order.
+    ''' </summary>
+    Private Sub contarlineas()
+        ElementosTotales = System.IO.File.ReadAllLines(Application.StartupPath & "\" & archivo).Length
+    End Sub
+
+    ''' <summary>
+    ''' The command stored under this name to run at Windows start-up, or "" when there is none.
+    ''' </summary>
+    Private Function comprobarEnInicio(ByVal nombre As String) As String
+        Dim clave As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+        If clave Is Nothing Then Return ""
+        Return clave.GetValue(nombre, "")
+    End Function
+
+    ''' <summary>
+    ''' Started with /m the window stays hidden in the tray: Application.Run shows the start form
+    ''' after Load, so Load's Me.Visible = False is applied again once it is shown.
+    ''' </summary>
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If Command() = "/m" Then Me.Visible = False
+    End Sub
+
+    Private Sub Historial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HistorialToolStripMenuItem.Click, ToolStripMenuItem5.Click
+        Form3.Show()
+    End Sub
+
+    Private Sub Buscador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuscadorToolStripMenuItem.Click, ToolStripMenuItem12.Click
+        Form4.Show()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Completa.Show()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Flotante.Show()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        mini.Show()
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        FImagenes.Show()
+    End Sub
+
+    Private Sub SiguienteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiguienteToolStripMenuItem.Click
+        Call Button1_Click(sender, New System.EventArgs())
+    End Sub
+
+    Private Sub PronunciarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PronunciarToolStripMenuItem.Click
+        PictureBox2_Click(sender, New System.EventArgs())
+    End Sub
+
+    ''' <summary>
+    ''' The tray title brings back the window, hidden when started with /m.
+    ''' </summary>
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
+        Me.Show()
+        Me.Activate()
+    End Sub
+
+    Private Sub SalidaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalidaToolStripMenuItem.Click
+        NFI.Visible = False
+        Application.Exit()
+    End Sub
+
+    Private Sub AcercToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercToolStripMenuItem.Click
+        Autor.Visible = True
+        Gracias.Visible = True
+    End Sub
+
+    Private Sub Autor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Autor.Click
+        Autor.Visible = False
+        Gracias.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Counts down the seconds, and the minutes, left to the next term.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        If Val(TRestante.Text) > 0 Then
+            TRestante.Text = Val(TRestante.Text) - 1
+        ElseIf Val(Tminrestante.Text) > 0 Then
+            Tminrestante.Text = Val(Tminrestante.Text) - 1
+            TRestante.Text = 59
+        End If
+    End Sub
+
+    Private Sub parada_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles parada.Click
+        Completa.Button2_Click(sender, e)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If Mostrarsolucion.Checked = True Then
+            TextBox1.Text = Tanterior
+        Else
+            TextBox1.Text = Tanterioreningles
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TextBox1.Text = Textoparaelclick
+    End Sub
+
+    ''' <summary>
+    ''' Sequential mode: shows the element asked for; a number past the end wraps to the first.
+    ''' </summary>
+    Private Sub ira_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ira.Click
+        Dim numero As String = InputBox("Número de elemento (1 a " & ElementosTotales & "):", "Ir al elemento")
+        If IsNumeric(numero) Then
+            elementoActual = CInt(numero) - 1
+            Call Button1_Click(sender, New System.EventArgs())
+        End If
+    End Sub
+
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        trd = New Threading.Thread(AddressOf ThreadTask4)
+        trd.IsBackground = True
+        trd.Start()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        System.Diagnostics.Process.Start("control.exe", "/name Microsoft.TextToSpeech")
+    End Sub
+
+    Private Sub Form1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+        estado.Text = gestado
+    End Sub
+
+    ''' <summary>
+    ''' One line of help in the status bar for the control under the mouse or the item clicked.
+    ''' </summary>
+    Private Sub Pista_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.MouseEnter,
+            Button6.MouseEnter, Button7.MouseEnter, Button8.MouseEnter, Button9.MouseEnter, parada.MouseEnter, Button4.MouseEnter,
+            Button3.MouseEnter, ira.MouseEnter, PictureBox3.MouseEnter, ToolStripMenuItem15.Click, aportaciones.Click,
+            vivienda.MouseEnter, adultos.MouseEnter, ToolStripMenuItem11.MouseEnter, Maleatorio.MouseEnter, Mglobo.MouseEnter,
+            Mostrarsolucion.MouseEnter, Mostrarsolucion.Click, SegundaOracion.MouseEnter, invertir.MouseEnter, invertir.Click,
+            ocultaringles.MouseEnter, mturbo.MouseEnter
+        Select Case sender.Name
+            Case "ToolStripMenuItem12" : estado.Text = "Busca un término, en inglés o en castellano, en la lista del modo actual."
+            Case "Button6" : estado.Text = "Abre la ventana flotante, siempre visible, con el término actual."
+            Case "Button7" : estado.Text = "Abre la pantalla completa, modo educativo para proyector."
+            Case "Button8" : estado.Text = "Abre la ventana mini, con sólo el término actual."
+            Case "Button9" : estado.Text = "Abre la ventana de imágenes asociadas al término en inglés."
+            Case "parada" : estado.Text = "Pausa o reanuda el paso automático de términos."
+            Case "Button4" : estado.Text = "Vuelve a mostrar el término anterior."
+            Case "Button3" : estado.Text = "Muestra las dos partes del término, en inglés y en castellano."
+            Case "ira" : estado.Text = "Va a un elemento de la lista por su número (modo secuencial)."
+            Case "PictureBox3" : estado.Text = "Pronuncia el texto que se muestra."
+            Case "ToolStripMenuItem15" : estado.Text = "Ayuda: pase el ratón sobre cada control para ver qué hace."
+            Case "aportaciones" : estado.Text = "Listas de términos por temas, aportadas por usuarios."
+            Case "vivienda" : estado.Text = "Términos sobre la vivienda: casa, alquiler, hipoteca ..."
+            Case "adultos" : estado.Text = "Inglés para adultos; se puede borrar desde el menú Principal."
+            Case "ToolStripMenuItem11" : estado.Text = "Carga una lista .txt con una línea inglés|castellano por término."
+            Case "Maleatorio" : estado.Text = "Marcado: términos al azar. Desmarcado: en orden, con ""ir al""."
+            Case "Mglobo" : estado.Text = "Muestra cada término en un globo junto al icono de la bandeja."
+            Case "Mostrarsolucion" : estado.Text = "Muestra la traducción junto al término en inglés."
+            Case "SegundaOracion" : estado.Text = "Pronuncia también la parte en castellano."
+            Case "invertir" : estado.Text = "Pronuncia primero la parte en castellano y después la inglesa."
+            Case "ocultaringles" : estado.Text = "Oculta la parte en inglés y muestra sólo la castellana."
+            Case "mturbo" : estado.Text = "Segundos entre términos en modo turbo."
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Every mode item without its own handler: its list becomes the current mode, as chungo_Click
+    ''' does it.
+    ''' </summary>
+    Private Sub Modo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Expresiones.Click, regulares.Click,
+            verbos.Click, Compuestos.Click, Palabrasdificiles.Click, propios.Click, Animales.Click, alimentos.Click, transporte.Click,
+            cocina.Click, Deportes.Click, Ropa.Click, Plantas.Click, Utensilios.Click, Hogar.Click, delautor.Click, ciencia.Click,
+            Urbano.Click, calendario.Click, naturaleza.Click, Ocio.Click, personas.Click, Salud.Click, sociedad.Click, vivienda.Click,
+            adultos.Click
+        Dim fichero As String = sender.Name & ".txt"
+        Select Case sender.Name
+            Case "regulares" : fichero = "Fregulares.txt"
+            Case "verbos" : fichero = "Fverbos.txt"
+            Case "Compuestos" : fichero = "Fcompuestos.txt"
+            Case "Palabrasdificiles" : fichero = "Fpalabras.txt"
+            Case "propios" : fichero = "PalabrasPersonales.txt"
+        End Select
+        CambiarModo(sender, fichero, sender.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Makes a list the current mode: only its menu item checked (none for an external list), the
+    ''' sequential order back at its first line, and a term of it shown.
+    ''' </summary>
+    Private Sub CambiarModo(ByVal item As ToolStripMenuItem, ByVal fichero As String, ByVal modo As String)
+        Try
+            For Each otro In ToolStripMenuItem3.DropDownItems.OfType(Of ToolStripMenuItem)().Concat(aportaciones.DropDownItems.OfType(Of ToolStripMenuItem)())
+                otro.Checked = otro Is item
+            Next
+            archivo = fichero
+            GArchivo = archivo
+            GModoactual = modo
+            Label1.Text = "Modo actual: " & GModoactual
+            If Maleatorio.Checked = False Then
+                elementoActual = 0
+                contarlineas()
+            End If
+            Call Button1_Click(item, New System.EventArgs())
+        Catch
+        End Try
+    End Sub
+
+    Private Sub BorrarModoAdultoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarModoAdultoToolStripMenuItem.Click
+        System.IO.File.Delete(Application.StartupPath & "\adultos.txt")
+        adultos.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' A user's list is copied beside the program and becomes the current mode.
+    ''' </summary>
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+        Dim dialogo As New OpenFileDialog
+        dialogo.Filter = "Listas de términos (*.txt)|*.txt"
+        If dialogo.ShowDialog() = DialogResult.OK Then
+            Dim fichero As String = System.IO.Path.GetFileName(dialogo.FileName)
+            System.IO.File.Copy(dialogo.FileName, Application.StartupPath & "\" & fichero, True)
+            CambiarModo(Nothing, fichero, System.IO.Path.GetFileNameWithoutExtension(fichero))
+        End If
+    End Sub
+
+    Private Sub EditarModoActualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditarModoActualToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("notepad.exe", Application.StartupPath & "\" & archivo)
+    End Sub
+
+    Private Sub Maleatorio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Maleatorio.CheckedChanged
+        Try
+            If Maleatorio.Checked = False Then
+                elementoActual = 0
+                contarlineas()
+            End If
+        Catch
+        End Try
+        ira.Visible = Not Maleatorio.Checked
+    End Sub
+
+    ''' <summary>
+    ''' The current term is shown again at once, as Button1_Click shows it under these options.
+    ''' </summary>
+    Private Sub Mostrarsolucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mostrarsolucion.CheckedChanged, ocultaringles.CheckedChanged
+        If Mostrarsolucion.Checked = True Then
+            TextBox1.Text = Join(phrase, vbNewLine)
+        Else
+            TextBox1.Text = phrase(0)
+            Textoparaelclick = phrase(0) & vbNewLine & phrase(1)
+        End If
+        If ocultaringles.Checked = True Then
+            TextBox1.Text = vbNewLine & encastellano
+        End If
+    End Sub
+
+    Private Sub Opcion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mglobo.CheckedChanged, SegundaOracion.CheckedChanged, invertir.CheckedChanged
+        Dim nombre As String = sender.Text
+        If sender Is invertir Then nombre = "Pronunciar primero en castellano"
+        If sender.Checked Then
+            estado.Text = "Opción """ & nombre & """ activada."
+        Else
+            estado.Text = "Opción """ & nombre & """ desactivada."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The time between terms: the turbo bar in milliseconds while turbo is on, else the minutes.
+    ''' </summary>
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged, modoturbo.CheckedChanged, mturbo.Scroll
+        mturbo.Enabled = modoturbo.Checked
+        If modoturbo.Checked = True Then
+            Timer1.Interval = mturbo.Value
+            Tminrestante.Text = 0
+            TRestante.Text = CInt(mturbo.Value / 1000)
+        Else
+            Timer1.Interval = (NumericUpDown1.Value * 60) * 1000
+            Tminrestante.Text = NumericUpDown1.Value - 1
+            TRestante.Text = 59
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each page of the author's site.
+    ''' </summary>
+    Private Sub Pagina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click, ToolStripMenuItem18.Click,
+            ToolStripMenuItem7.Click, EscucharRadioEnInglésToolStripMenuItem.Click, EnviaTusFicherosDePalabrasToolStripMenuItem.Click,
+            EnviaTusFicherosDePalabrasToolStripMenuItem1.Click, DescargaUnaAportaciónDeUnUsuarioToolStripMenuItem.Click,
+            TrucosYConsideracionesToolStripMenuItem.Click
+        Dim pagina As String = "traductor"
+        Select Case sender.Name
+            Case "ToolStripMenuItem14" : pagina = "rememberme-android"
+            Case "EscucharRadioEnInglésToolStripMenuItem" : pagina = "donativo"
+            Case "EnviaTusFicherosDePalabrasToolStripMenuItem", "EnviaTusFicherosDePalabrasToolStripMenuItem1" : pagina = "rememberme/envia-tus-ficheros"
+            Case "DescargaUnaAportaciónDeUnUsuarioToolStripMenuItem" : pagina = "rememberme/aportaciones"
+            Case "TrucosYConsideracionesToolStripMenuItem" : pagina = "rememberme/trucos"
+        End Select
+        System.Diagnostics.Process.Start("http://www.autor.example/" & pagina)
+    End Sub
+
+    ''' <summary>
+    ''' Switches running at Windows start-up, hidden in the tray (/m), on or off.
+    ''' </summary>
+    Private Sub Iniciarenwindows_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Iniciarenwindows.Click, ToolStripMenuItem19.Click
+        Dim clave As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+        If comprobarEnInicio("Remember") = "" Then
+            clave.SetValue("Remember", Application.ExecutablePath & " /m")
+            Iniciarenwindows.Text = "Ejecutar al  iniciar Windows /Activado"
+        Else
+            clave.DeleteValue("Remember", False)
+            Iniciarenwindows.Text = "Ejecutar al  iniciar Windows /desactivado"
+        End If
+        ToolStripMenuItem19.Text = Iniciarenwindows.Text
+        clave.Close()
+    End Sub
 End Class
