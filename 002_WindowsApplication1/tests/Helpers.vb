@@ -28,7 +28,8 @@ Module Helpers
         ' The pointer stays off the window, whose MouseEnter rewrites the status line.
         Cursor.Position = New Point(0, 0)
         Dim f As Form1 = CallByName(Forms, "Form1", CallType.Get)
-        f.Show()
+        ' The first term is spoken as the window starts.
+        Spoken(Sub() f.Show(), 1)
         Application.DoEvents()
         Return f
     End Function

@@ -137,7 +137,7 @@ Public Class TermTests
         Dim c = CType(Ventana("Completa"), Completa)
         c.Show()
         Dim total = CType(Ventana("Form3"), Form3).Total.Text
-        c.Button1.PerformClick()
+        Spoken(Sub() c.Button1.PerformClick(), 1)
         Assert.Equal(CStr(CInt(total) + 1), CType(Ventana("Form3"), Form3).Total.Text)
         Assert.Equal({eningles}, Spoken(Sub() c.Button3.PerformClick(), 1))
         c.Button2.PerformClick()
