@@ -13,11 +13,16 @@ Module Helpers
 
     ''' <summary>Closes and disposes every window of the program.</summary>
     Sub CerrarVentanas()
+        ' The tray icon is taken down first: Mono's finalizer of a tray icon still up crashes at exit.
+        For Each principal In Application.OpenForms.OfType(Of Form1)().ToList()
+            principal.NFI.Visible = False
+        Next
         For Each nombre In {"Completa", "Flotante", "mini", "Form3", "Form4", "FImagenes", "Form1"}
             CallByName(Forms, nombre, CallType.Set, New Object() {Nothing})
         Next
         ' Default instances belong to the thread that made them; a test may run on another one.
-        For Each abierta In Application.OpenForms.Cast(Of Form)().ToList()
+        ' Only the program's own windows: they dispose the tray icon's windows themselves.
+        For Each abierta In Application.OpenForms.Cast(Of Form)().Where(Function(v) v.GetType().Assembly Is GetType(Form1).Assembly).ToList()
             abierta.Dispose()
         Next
     End Sub
