@@ -607,20 +607,8 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Speak with no flags returns only after speaking ends, so on a worker thread it does not
-    ''' freeze the form. Late binding needs Option Strict Off and a registered SAPI voice, and any
-    ''' COM error is swallowed.
-    ''' </summary>
     Private Sub ThreadTask4()
-        Try
-
-            Dim objVoice As Object
-            objVoice = CreateObject("SAPI.spvoice")
-            objVoice.Speak(TextBox1.Text)
-        Catch
-        End Try
-
+        Pronunciar(TextBox1.Text)
     End Sub
 
     ''' <summary>
@@ -648,6 +636,11 @@ Partial Public Class Form1
         Pronunciar(eningles)
     End Sub
 
+    ''' <summary>
+    ''' Speak with no flags returns only after speaking ends, so on a worker thread it does not
+    ''' freeze the form. Late binding needs Option Strict Off and a registered SAPI voice, and any
+    ''' COM error is swallowed.
+    ''' </summary>
     Private Sub Pronunciar(ByVal texto As String)
         Try
             Dim objVoice As Object
