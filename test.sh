@@ -4,7 +4,8 @@
 set -u
 cd "$(dirname "$0")"
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a "$0" "$@"; fi
-export MONO_IOMAP=all
+# The stand-ins for Windows programs (stubs/notepad.exe, stubs/control.exe) come first on PATH.
+export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all
 dotnet build WindowsApplications.sln -nologo -v q || exit 1
 passed=0; failed=0; rc=0
 for dir in */tests/bin/Debug/net48; do

@@ -103,6 +103,36 @@ Module Helpers
         Return salida.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("SAPI.spvoice: ")).Select(Function(l) l.Substring(14).TrimEnd(vbCr)).ToList()
     End Function
 
+    Private Declare Function dup Lib "libc" (descriptor As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (descriptor As Integer, destino As Integer) As Integer
+    Private Declare Function open Lib "libc" (ruta As String, flags As Integer) As Integer
+    Private Declare Function close Lib "libc" (descriptor As Integer) As Integer
+
+    ''' <summary>
+    ''' Runs the action and returns the lines that the programs it starts (the stand-ins on PATH)
+    ''' write on the standard output they take over from this process.
+    ''' </summary>
+    Function Ejecutado(action As Action, expected As Integer) As String()
+        Dim archivo = IO.Path.GetTempFileName()
+        Dim anterior = dup(1)
+        Dim destino = open(archivo, 1)
+        dup2(destino, 1)
+        Try
+            action()
+            Dim limite = Date.Now.AddSeconds(10)
+            Do While IO.File.ReadAllLines(archivo).Length < expected AndAlso Date.Now < limite
+                Threading.Thread.Sleep(20)
+            Loop
+            Threading.Thread.Sleep(200)
+        Finally
+            dup2(anterior, 1)
+            close(anterior)
+            close(destino)
+        End Try
+        Ejecutado = IO.File.ReadAllLines(archivo)
+        IO.File.Delete(archivo)
+    End Function
+
     ''' <summary>Raises a control's event (MouseEnter, Scroll, Tick ...) through its protected On method.</summary>
     Sub Raise(target As Object, eventName As String)
         target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})

@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports WindowsApplication1
 
 ''' <summary>The modes of the Modo menu and their word lists.</summary>
@@ -103,8 +102,10 @@ Public Class ModeTests
     End Sub
 
     <Fact>
-    Public Sub EditarHandsTheCurrentListToProcessStart()
+    Public Sub EditarOpensTheCurrentListInNotepad()
         Dim f = ShownForm1()
-        Assert.Throws(Of Win32Exception)(Sub() f.EditarModoActualToolStripMenuItem.PerformClick())
+        Dim lineas = Lista(GArchivo)
+        Assert.Equal({"notepad.exe: " & IO.Path.Combine(Application.StartupPath, GArchivo)}.Concat(lineas),
+                     Ejecutado(Sub() f.EditarModoActualToolStripMenuItem.PerformClick(), lineas.Length + 1))
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports WindowsApplication1
 
 ''' <summary>Windows, tray menu, countdown, navigation and hints.</summary>
@@ -153,11 +152,11 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub SpeakerSpeaksTheTextShownAndSoundSettingsGoToProcessStart()
+    Public Sub SpeakerSpeaksTheTextShownAndSoundSettingsOpenTheControlPanel()
         Dim f = ShownForm1()
         f.Mostrarsolucion.Checked = False
         Assert.Equal({f.TextBox1.Text}, Spoken(Sub() Raise(f.PictureBox3, "Click"), 1))
-        Assert.Throws(Of Win32Exception)(Sub() f.Button5.PerformClick())
+        Assert.Equal({"control.exe: /name Microsoft.TextToSpeech"}, Ejecutado(Sub() f.Button5.PerformClick(), 1))
     End Sub
 
     <Fact>
