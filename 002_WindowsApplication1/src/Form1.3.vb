@@ -159,7 +159,7 @@ Partial Public Class Form1
     ''' next item in order or at random, then updates the main, floating, full-screen and mini
     ''' views, the history, the balloon and speech. Any failure sets the read-error status.
     ''' </summary>
-    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, SiguienteToolStripMenuItem.Click
         Dim lineasleidas As Integer
         Dim elementos As Integer
         lineasleidas = 0
@@ -614,7 +614,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Speaks the English half of the current term on a background thread.
     ''' </summary>
-    Public Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+    Public Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click, PronunciarToolStripMenuItem.Click
         trd = New Threading.Thread(AddressOf Paraingles)
         trd.IsBackground = True
         trd.Start()
@@ -696,14 +696,6 @@ Partial Public Class Form1
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         FImagenes.Show()
-    End Sub
-
-    Private Sub SiguienteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiguienteToolStripMenuItem.Click
-        Call Button1_Click(sender, New System.EventArgs())
-    End Sub
-
-    Private Sub PronunciarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PronunciarToolStripMenuItem.Click
-        PictureBox2_Click(sender, New System.EventArgs())
     End Sub
 
     ''' <summary>
