@@ -124,7 +124,7 @@ Public Class Form1
         For i = 1 To camp
             If i = camp Then
                 If i = 1 Then
-                    TextBox1.Text = TextBox1.Text & "(campo" & i & ")" & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34) & " VALUES (" & Chr(34)
+                    TextBox1.Text = TextBox1.Text & "(campo" & i & ")" & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34) & " VALUES ('val" & i & "')" & Chr(34)
                 Else
                     TextBox1.Text = TextBox1.Text & "campo" & i & ")" & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34) & " VALUES ("
                     ' The values list is built only once, after the last column, with one 'valN'

@@ -57,7 +57,7 @@ Public Class Form1Tests
         f.campos.Text = "1"
         f.tabla.Text = "t"
         f.Button4.PerformClick()
-        Assert.EndsWith("& ""(campo1)"" _" & vbNewLine & vbTab & vbTab & "& "" VALUES (""", f.TextBox1.Text)
+        Assert.EndsWith("& ""(campo1)"" _" & vbNewLine & vbTab & vbTab & "& "" VALUES ('val1')""", f.TextBox1.Text)
     End Sub
 
     <Fact>
