@@ -150,7 +150,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
-
+            estado.Text = "Se ha producido un error en la lectura ..."
         End Try
     End Sub
 
@@ -165,9 +165,9 @@ Partial Public Class Form1
         lineasleidas = 0
         Dim fichero As String = Application.StartupPath & "\" & archivo
         Dim devuelta As String
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             If (System.IO.File.Exists(fichero)) Then
-                Dim sr As System.IO.StreamReader
                 sr = New System.IO.StreamReader(Application.StartupPath & "\" & archivo)
                 Dim lista As List(Of String)
                 lista = New List(Of String)
@@ -373,6 +373,8 @@ Partial Public Class Form1
         Catch ex As Exception
             estado.Text = "Se ha producido un error en la lectura ..."
 
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
 
     End Sub

@@ -1,10 +1,10 @@
 Public Class Form4
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Flector As System.IO.StreamReader = Nothing
         Try
             Dim Linea As String
             Dim Splitt() As String
-            Dim Flector As System.IO.StreamReader
             Dim Coincidencia As String
             Dim total As Integer
             RBusqueda.Text = ""
@@ -21,7 +21,7 @@ C:
                 If Not Linea Is Nothing Then
                     If Coincidencia Then
                         ' Each line holds a pair separated by "|"; a line without one makes
-                        ' Splitt(1) fail and silently ends the search.
+                        ' Splitt(1) fail and ends the search with the read error shown.
                         Splitt = Split(Linea, "|", -1, vbTextCompare)
                         RBusqueda.Text = RBusqueda.Text & Splitt(0) & vbNewLine & Splitt(1) & vbNewLine & "-------------------------------------" & vbNewLine
                         total = total + 1
@@ -36,6 +36,9 @@ C:
                 Testado.Text = "No se ha especificado un término de búsqueda."
             End If
         Catch ex As Exception
+            Testado.Text = "Se ha producido un error en la lectura ..."
+        Finally
+            If Flector IsNot Nothing Then Flector.Close()
         End Try
     End Sub
 
