@@ -12,62 +12,62 @@ Public Class Form1
                 Dim Textorig As String = TextBox1.Text
                 ' Replace is case-sensitive here, so only upper-case keywords are wrapped; "SELECT
                 ' a" becomes sql ="SELECT" _ followed by a new line holding " a".
-                Textorig = Textorig.Replace("SELECT", "sql =" & Chr(34) & "SELECT" & Chr(34) & " _" & vbNewLine)
-                Textorig = Textorig.Replace("INSERT", "sql =" & Chr(34) & "INSERT" & Chr(34) & " _" & vbNewLine)
-                Textorig = Textorig.Replace("DELETE", "sql= " & Chr(34) & "DELETE" & Chr(34) & " _" & vbNewLine)
-                Textorig = Textorig.Replace("UPDATE", "sql= " & Chr(34) & "UPDATE" & Chr(34) & " _" & vbNewLine)
-                Textorig = Textorig.Replace("FROM", "& FROM" & Chr(34) & " _" & vbNewLine)
-                Textorig = Textorig.Replace("" & Chr(9), "")
+                Textorig = Textorig.Replace("SELECT", "sql =" & ControlChars.Quote & "SELECT" & ControlChars.Quote & " _" & vbNewLine)
+                Textorig = Textorig.Replace("INSERT", "sql =" & ControlChars.Quote & "INSERT" & ControlChars.Quote & " _" & vbNewLine)
+                Textorig = Textorig.Replace("DELETE", "sql= " & ControlChars.Quote & "DELETE" & ControlChars.Quote & " _" & vbNewLine)
+                Textorig = Textorig.Replace("UPDATE", "sql= " & ControlChars.Quote & "UPDATE" & ControlChars.Quote & " _" & vbNewLine)
+                Textorig = Textorig.Replace("FROM", "& FROM" & ControlChars.Quote & " _" & vbNewLine)
+                Textorig = Textorig.Replace(vbTab, "")
 
                 ' Each comma closes the current literal and starts a continuation line: "a,b"
                 ' becomes a," _ then b on the next line.
-                Textorig = Textorig.Replace(",", "," & Chr(34) & " _" & vbNewLine)
+                Textorig = Textorig.Replace(",", "," & ControlChars.Quote & " _" & vbNewLine)
                 Textorig = Textorig.Replace(vbNewLine, vbNewLine & "& ")
-                Textorig = Textorig.Replace("&", "& " & Chr(34))
-                Textorig = Textorig.Replace("& " & Chr(10), "& ")
+                Textorig = Textorig.Replace("&", "& " & ControlChars.Quote)
+                Textorig = Textorig.Replace("& " & vbLf, "& ")
                 ' From here on the text holds no carriage returns, so line breaks are bare line
                 ' feeds.
-                Textorig = Textorig.Replace(Chr(13), "")
-                Textorig = Textorig.Replace(Chr(34) & " " & vbNewLine, "")
-                Textorig = Textorig.Replace(Chr(34) & " " & Chr(10), "")
-                Textorig = Textorig.Replace("&", "& " & Chr(34))
-                Textorig = Textorig.Replace(Chr(34) & " " & Chr(34), Chr(34))
-                Textorig = Textorig.Replace("" & Chr(34) & Chr(9), "")
-                Textorig = Textorig.Replace("]", "]" & Chr(34) & " _")
+                Textorig = Textorig.Replace(vbCr, "")
+                Textorig = Textorig.Replace(ControlChars.Quote & " " & vbNewLine, "")
+                Textorig = Textorig.Replace(ControlChars.Quote & " " & vbLf, "")
+                Textorig = Textorig.Replace("&", "& " & ControlChars.Quote)
+                Textorig = Textorig.Replace(ControlChars.Quote & " " & ControlChars.Quote, ControlChars.Quote)
+                Textorig = Textorig.Replace(ControlChars.Quote & vbTab, "")
+                Textorig = Textorig.Replace("]", "]" & ControlChars.Quote & " _")
                 Textorig = Textorig.Replace("       ,", ",")
-                Textorig = Textorig.Replace("& " & Chr(34) & "," & Chr(34) & " _" & vbNewLine, "")
-                Textorig = Textorig.Replace("& " & Chr(34) & " [", "& " & Chr(34) & "[")
-                Textorig = Textorig.Replace("& " & Chr(34) & "," & Chr(34) & " _" & vbNewLine, "")
+                Textorig = Textorig.Replace("& " & ControlChars.Quote & "," & ControlChars.Quote & " _" & vbNewLine, "")
+                Textorig = Textorig.Replace("& " & ControlChars.Quote & " [", "& " & ControlChars.Quote & "[")
+                Textorig = Textorig.Replace("& " & ControlChars.Quote & "," & ControlChars.Quote & " _" & vbNewLine, "")
 
-                Textorig = Textorig.Replace("   " & Chr(9) & Chr(9) & "& ", "")
+                Textorig = Textorig.Replace("   " & vbTab & vbTab & "& ", "")
                 Textorig = Textorig.Replace(" _.", "")
-                Textorig = Textorig.Replace("& " & Chr(34) & "," & Chr(34) & " _", "")
+                Textorig = Textorig.Replace("& " & ControlChars.Quote & "," & ControlChars.Quote & " _", "")
 
                 ''''''''''''FIN OTROS  y limpieza
 
 
                 Textorig = Textorig.Replace(vbNewLine, "")
-                Textorig = Textorig.Replace(Chr(13), "")
+                Textorig = Textorig.Replace(vbCr, "")
                 Textorig = Textorig.Replace(vbNewLine & vbNewLine, "")
-                Textorig = Textorig.Replace(Chr(13), "")
+                Textorig = Textorig.Replace(vbCr, "")
                 Textorig = Textorig.Replace(vbNewLine & vbNewLine, vbNewLine)
                 ' String.Replace makes one left-to-right pass, so three line feeds in a row become
                 ' two, not one.
-                Textorig = Textorig.Replace("" & Chr(10) & Chr(10), Chr(10))
+                Textorig = Textorig.Replace(vbLf & vbLf, vbLf)
 
-                Textorig = Textorig.Replace("" & Chr(34) & " FROM", "FROM")
-                Textorig = Textorig.Replace("& ", "" & Chr(9) & Chr(9) & Chr(9) & "& ")
+                Textorig = Textorig.Replace(ControlChars.Quote & " FROM", "FROM")
+                Textorig = Textorig.Replace("& ", vbTab & vbTab & vbTab & "& ")
                 ' Rejoins adjacent bracketed names left as ]"[ into ].[, so [dbo]"[t] becomes
                 ' [dbo].[t].
-                Textorig = Textorig.Replace("]" & Chr(34) & "[", "].[")
-                Textorig = Textorig.Replace("   " & Chr(9) & Chr(9) & Chr(9), "")
+                Textorig = Textorig.Replace("]" & ControlChars.Quote & "[", "].[")
+                Textorig = Textorig.Replace("   " & vbTab & vbTab & vbTab, "")
                 Textorig = Textorig.Replace("& FROM", " FROM")
                 Textorig = Textorig.Replace("   WHERE", " WHERE")
 
                 ' Closes the literal after each semicolon.
-                Textorig = Textorig.Replace("" & ";", ";" & Chr(34))
+                Textorig = Textorig.Replace(";", ";" & ControlChars.Quote)
                 Textorig = Textorig.Replace("   ", " ")
-                Textorig = Textorig.Replace(" " & Chr(34) & "[", " " & Chr(34) & ",[")
+                Textorig = Textorig.Replace(" " & ControlChars.Quote & "[", " " & ControlChars.Quote & ",[")
                 Textorig = Textorig.Replace("  ", " ")
 
 
@@ -83,7 +83,7 @@ Public Class Form1
 
     Private Sub Button2_Click(sender As Object, e As EventArgs)
 
-        TextBox1.Text = TextBox1.Text.Replace(",", vbNewLine & "& " & Chr(34))
+        TextBox1.Text = TextBox1.Text.Replace(",", vbNewLine & "& " & ControlChars.Quote)
     End Sub
 
     Private Sub TextBox1_DoubleClick(sender As Object, e As EventArgs) Handles TextBox1.DoubleClick
@@ -112,8 +112,7 @@ Public Class Form1
         TextBox1.Text = ""
         ' The header opens the literal that the column loop keeps extending; the table name is
         ' inserted as typed.
-        TextBox1.Text = "SQL= " & Chr(34) & "INSERT INTO " & tabla.Text & " " & Chr(34) & " _" & vbNewLine & "" & Chr(9) & "& " & Chr(34)
-        TextBox1.Text = TextBox1.Text
+        TextBox1.Text = "SQL= " & ControlChars.Quote & "INSERT INTO " & tabla.Text & " " & ControlChars.Quote & " _" & vbNewLine & vbTab & "& " & ControlChars.Quote
         ' Val reads the leading number and gives 0 for text like "abc" or for negative values the
         ' loop then skips, so only the header is written; a fractional count is rounded when
         ' stored, e.g. "3.7" gives 4.
@@ -124,16 +123,16 @@ Public Class Form1
         For i = 1 To camp
             If i = camp Then
                 If i = 1 Then
-                    TextBox1.Text = TextBox1.Text & "(campo" & i & ")" & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34) & " VALUES ('val" & i & "')" & Chr(34)
+                    TextBox1.Text = TextBox1.Text & "(campo" & i & ")" & ControlChars.Quote & " _" & vbNewLine & vbTab & vbTab & "& " & ControlChars.Quote & " VALUES ('val" & i & "')" & ControlChars.Quote
                 Else
-                    TextBox1.Text = TextBox1.Text & "campo" & i & ")" & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34) & " VALUES ("
+                    TextBox1.Text = TextBox1.Text & "campo" & i & ")" & ControlChars.Quote & " _" & vbNewLine & vbTab & vbTab & "& " & ControlChars.Quote & " VALUES ("
                     ' The values list is built only once, after the last column, with one 'valN'
                     ' per field; for camp = 2 the tail is VALUES ('val1','val2')".
                     For i2 = 1 To camp
                         If i2 <> camp Then
                             TextBox1.Text = TextBox1.Text & "'val" & i2 & "',"
                         Else
-                            TextBox1.Text = TextBox1.Text & "'val" & i2 & "')" & Chr(34)
+                            TextBox1.Text = TextBox1.Text & "'val" & i2 & "')" & ControlChars.Quote
                         End If
 
                     Next
@@ -141,9 +140,9 @@ Public Class Form1
                 End If
             Else
                 If i = 1 Then
-                    TextBox1.Text = TextBox1.Text & "" & Chr(9) & Chr(9) & "(campo" & i & "," & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34)
+                    TextBox1.Text = TextBox1.Text & vbTab & vbTab & "(campo" & i & "," & ControlChars.Quote & " _" & vbNewLine & vbTab & vbTab & "& " & ControlChars.Quote
                 Else
-                    TextBox1.Text = TextBox1.Text & "campo" & i & "," & Chr(34) & " _" & vbNewLine & "" & Chr(9) & Chr(9) & "& " & Chr(34)
+                    TextBox1.Text = TextBox1.Text & "campo" & i & "," & ControlChars.Quote & " _" & vbNewLine & vbTab & vbTab & "& " & ControlChars.Quote
                 End If
 
             End If
@@ -169,8 +168,7 @@ Public Class Form1
         Try
             Label3.Text = "Trabajando ..."
             TextBox1.Text = ""
-            TextBox1.Text = "SQL= " & Chr(34) & "UPDATE " & tabla.Text & " SET " & Chr(34) & " _" & vbNewLine & "& " & Chr(34)
-            TextBox1.Text = TextBox1.Text
+            TextBox1.Text = "SQL= " & ControlChars.Quote & "UPDATE " & tabla.Text & " SET " & ControlChars.Quote & " _" & vbNewLine & "& " & ControlChars.Quote
             Dim camp As Integer = Val(campos.Text)
             For i = 1 To camp
                 ' The last column closes the literal with no continuation; the i = 1 branches
@@ -178,15 +176,15 @@ Public Class Form1
                 ' 'valor1'," _ then & "columna2 = 'valor2'".
                 If i = camp Then
                     If i = 1 Then
-                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'" & Chr(34)
+                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'" & ControlChars.Quote
                     Else
-                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'" & Chr(34)
+                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'" & ControlChars.Quote
                     End If
                 Else
                     If i = 1 Then
-                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'," & Chr(34) & " _" & vbNewLine & "& " & Chr(34)
+                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'," & ControlChars.Quote & " _" & vbNewLine & "& " & ControlChars.Quote
                     Else
-                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'," & Chr(34) & " _" & vbNewLine & "& " & Chr(34)
+                        TextBox1.Text = TextBox1.Text & "columna" & i & " = 'valor" & i & "'," & ControlChars.Quote & " _" & vbNewLine & "& " & ControlChars.Quote
                     End If
 
 
