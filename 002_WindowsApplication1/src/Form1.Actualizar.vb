@@ -15,10 +15,10 @@ Partial Public Class Form1
     Public Shared URL As New Regex("(http|ftp|https):\/\/[\w\-_]+(\.[\w\-_]+)+([\w\-\.,@?^=%&amp;:/~\+#]*[\w\-\@?^=%&amp;/~\+#])", RegexOptions.Compiled)
 
     ''' <summary>
-    ''' Backs up the five word-list files, then replaces archivo with the file at SubString. Returns
+    ''' Backs up the five word-list files, then replaces archivo with the file at direccion. Returns
     ''' "OK" on success and "NO" if any step throws. Nothing is done for PalabrasPersonales.txt.
     ''' </summary>
-    Public Function IsURLValid(ByRef SubString As String) As String
+    Public Function DescargarActualizacion(ByRef direccion As String) As String
         If archivo <> "PalabrasPersonales.txt" Then
             Try
                 'VACIAMOS BACKUP DE SEGURIDAD
@@ -41,7 +41,7 @@ Partial Public Class Form1
                 ' The download blocks the UI thread, so the status text is painted now or not
                 ' until it finishes.
                 Application.DoEvents()
-                My.Computer.Network.DownloadFile(SubString, Application.StartupPath & "\" & archivo)
+                My.Computer.Network.DownloadFile(direccion, Application.StartupPath & "\" & archivo)
 
                 Return "OK"
 

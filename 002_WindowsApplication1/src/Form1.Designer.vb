@@ -107,7 +107,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.modoglobo = New System.Windows.Forms.CheckBox()
+        Me.activarsonido = New System.Windows.Forms.CheckBox()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.modoturbo = New System.Windows.Forms.CheckBox()
         Me.Maleatorio = New System.Windows.Forms.CheckBox()
@@ -812,18 +812,18 @@ Partial Class Form1
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "(revisar asistente  - Windows 8)"
         '
-        'modoglobo
+        'activarsonido
         '
-        Me.modoglobo.AutoSize = True
-        Me.modoglobo.Checked = True
-        Me.modoglobo.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.modoglobo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.modoglobo.Location = New System.Drawing.Point(248, 213)
-        Me.modoglobo.Name = "modoglobo"
-        Me.modoglobo.Size = New System.Drawing.Size(93, 17)
-        Me.modoglobo.TabIndex = 15
-        Me.modoglobo.Text = "Activar sonido"
-        Me.modoglobo.UseVisualStyleBackColor = True
+        Me.activarsonido.AutoSize = True
+        Me.activarsonido.Checked = True
+        Me.activarsonido.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.activarsonido.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.activarsonido.Location = New System.Drawing.Point(248, 213)
+        Me.activarsonido.Name = "activarsonido"
+        Me.activarsonido.Size = New System.Drawing.Size(93, 17)
+        Me.activarsonido.TabIndex = 15
+        Me.activarsonido.Text = "Activar sonido"
+        Me.activarsonido.UseVisualStyleBackColor = True
         '
         'Button2
         '
@@ -1223,7 +1223,7 @@ Partial Class Form1
         Me.Controls.Add(Me.modoturbo)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.PictureBox2)
-        Me.Controls.Add(Me.modoglobo)
+        Me.Controls.Add(Me.activarsonido)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Button1)

@@ -340,7 +340,7 @@ Partial Public Class Form1
                 ' actually stays.
                 NFI.ShowBalloonTip(14000)
             End If
-            If modoglobo.Checked = True Then
+            If activarsonido.Checked = True Then
                 Try
                     If Not invertir.Checked = True Then
                         PictureBox2_Click(sender, New System.EventArgs())
@@ -360,7 +360,7 @@ Partial Public Class Form1
 
                         End If
                     Else
-                        trd = New Threading.Thread(AddressOf ThreadTask3)
+                        trd = New Threading.Thread(AddressOf PronunciarInvertido)
                         trd.IsBackground = True
                         trd.Start()
 
@@ -388,17 +388,17 @@ Partial Public Class Form1
             ' DoEvents lets the loading indicator paint before the network checks block the UI
             ' thread.
             Application.DoEvents()
-            Dim ubicaciondriver As String
+            Dim direccion As String
             Dim vercion As String = My.Application.Info.Version.ToString()
             estado.Text = "Buscando actualizaciones de frases..."
             ' The author's server, unless the setting ACTUALIZAR_URL names another base address.
-            ubicaciondriver = "http://www.autor.example/rememberme/"
-            If Environ("ACTUALIZAR_URL") <> "" Then ubicaciondriver = Environ("ACTUALIZAR_URL")
-            ubicaciondriver = ubicaciondriver + archivo
+            direccion = "http://www.autor.example/rememberme/"
+            If Environ("ACTUALIZAR_URL") <> "" Then direccion = Environ("ACTUALIZAR_URL")
+            direccion = direccion + archivo
             If My.Computer.Network.IsAvailable Then
                 ' Only the exact result "OK" counts as success. Any other result shows the
                 ' administrator hint.
-                If IsURLValid(ubicaciondriver) = "OK" Then
+                If DescargarActualizacion(direccion) = "OK" Then
                     If archivo = "Fremember.txt" Then
                         estado.Text = "Frases actualizadas a fecha de " & DateTime.Now.ToString()
                     Else
@@ -609,7 +609,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ThreadTask4()
+    Private Sub PronunciarMostrado()
         Pronunciar(TextBox1.Text)
     End Sub
 
@@ -633,7 +633,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Inverted speech: the Spanish half first, then the English one.
     ''' </summary>
-    Private Sub ThreadTask3()
+    Private Sub PronunciarInvertido()
         Pronunciar(encastellano)
         Pronunciar(eningles)
     End Sub
@@ -763,7 +763,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        trd = New Threading.Thread(AddressOf ThreadTask4)
+        trd = New Threading.Thread(AddressOf PronunciarMostrado)
         trd.IsBackground = True
         trd.Start()
     End Sub

@@ -32,7 +32,7 @@ Partial Public Class Form1
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents modoglobo As System.Windows.Forms.CheckBox
+    Friend WithEvents activarsonido As System.Windows.Forms.CheckBox
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents supervicencia As System.Windows.Forms.ToolStripMenuItem

@@ -111,7 +111,7 @@ Public Class TermTests
         f.invertir.Checked = True
         Dim invertidas = Spoken(Sub() f.Button1.PerformClick(), 2)
         Assert.Equal({encastellano, eningles}, invertidas)
-        f.modoglobo.Checked = False
+        f.activarsonido.Checked = False
         Assert.Empty(Spoken(Sub() f.Button1.PerformClick(), 0))
     End Sub
 
