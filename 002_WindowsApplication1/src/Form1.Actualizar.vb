@@ -7,7 +7,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "1"
     ''' <summary>
     ''' Shared and compiled, so the pattern is built once for all forms. It needs an http, https or
     ''' ftp scheme, a host with at least one dot, and an optional path.
@@ -60,8 +59,6 @@ Partial Public Class Form1
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-
-#End Region
 
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
     End Sub

@@ -11,12 +11,11 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             solounavez = True
-            Dim a As String = Command()
 
             ' "/m" must be the whole argument string. This path starts hidden in the tray, skips
             ' the startup-registration check and the first Button1_Click, and the first item
             ' appears only on the first timer tick.
-            If a = "/m" Then
+            If Command() = "/m" Then
                 TextBox1.Text = "Bienvenidos" + vbNewLine + "Welcome"
 
                 TRestante.Text = ""
@@ -389,7 +388,6 @@ Partial Public Class Form1
             ' thread.
             Application.DoEvents()
             Dim direccion As String
-            Dim vercion As String = My.Application.Info.Version.ToString()
             estado.Text = "Buscando actualizaciones de frases..."
             ' The author's server, unless the setting ACTUALIZAR_URL names another base address.
             direccion = "http://www.autor.example/rememberme/"
@@ -410,19 +408,13 @@ Partial Public Class Form1
 
                         Dim sr As System.IO.StreamReader
                         sr = New System.IO.StreamReader(Application.StartupPath & "\" & archivo)
-                        Dim lista As List(Of String)
-                        lista = New List(Of String)
-                        Dim r As Random
-                        r = New Random()
 
                         Dim nuevaslineas As Integer
-                        ' With no type this is Object and starts as Nothing. Nothing + 1 gives 1,
-                        ' so the count works the same as an Integer.
-                        Dim lineasleidas
+                        Dim lineasleidas As Integer
 
                         While sr.Peek() <> -1
 
-                            lista.Add(sr.ReadLine())
+                            sr.ReadLine()
                             lineasleidas += 1
                         End While
 

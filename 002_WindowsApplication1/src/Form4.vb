@@ -5,7 +5,7 @@ Public Class Form4
         Try
             Dim Linea As String
             Dim Splitt() As String
-            Dim Coincidencia As String
+            Dim Coincidencia As Integer
             Dim total As Integer
             RBusqueda.Text = ""
             If Tbusqueda.Text <> "" Then
@@ -13,10 +13,10 @@ Public Class Form4
                 ReDim Splitt(2)
                 Flector = New System.IO.StreamReader(Application.StartupPath & "\" & GArchivo)
                 total = 0
-C:
+SiguienteLinea:
                 Linea = Flector.ReadLine
                 ' InStr ignores case here and returns 0 for no match or when Linea is Nothing at
-                ' end of file; the stored text "0" reads as False.
+                ' end of file.
                 Coincidencia = InStr(Linea, Tbusqueda.Text, vbTextCompare)
                 If Not Linea Is Nothing Then
                     If Coincidencia Then
@@ -25,11 +25,11 @@ C:
                         Splitt = Split(Linea, "|", -1, vbTextCompare)
                         RBusqueda.Text = RBusqueda.Text & Splitt(0) & vbNewLine & Splitt(1) & vbNewLine & "-------------------------------------" & vbNewLine
                         total = total + 1
-                        Testado.Text = CStr(total) & " ocurrencias encontradas."
+                        Testado.Text = total & " ocurrencias encontradas."
                     End If
                 End If
                 ' Loops back until ReadLine returns Nothing at end of file.
-                If Not Linea Is Nothing Then GoTo C
+                If Not Linea Is Nothing Then GoTo SiguienteLinea
                 Flector.Close()
                 If total = 0 Then Testado.Text = "No se han encontrado ocurrencias."
             Else
