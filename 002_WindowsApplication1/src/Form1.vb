@@ -2,21 +2,12 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Because these fields are declared WithEvents, assigning a different control to one of them
-    ''' moves every Handles-clause handler onto the new object, and setting one to Nothing silently
-    ''' unhooks them. Renaming a field also breaks every Handles clause that names it.
-    ''' </summary>
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents Acerca As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread, so its handler may update controls
-    ''' directly but blocks the form while it runs.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents NFI As System.Windows.Forms.NotifyIcon
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -66,10 +57,6 @@ Partial Public Class Form1
     Friend WithEvents ocultaringles As System.Windows.Forms.CheckBox
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents TRestante As System.Windows.Forms.Label
-    ''' <summary>
-    ''' This second timer also ticks on the UI thread. If both timers drive the same display fields,
-    ''' their Tick handlers never run at the same moment, but they may interleave between ticks.
-    ''' </summary>
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Tminrestante As System.Windows.Forms.Label
@@ -154,43 +141,18 @@ Partial Public Class Form1
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' These threads run off the UI thread, so any code on them must not read or write the form's
-    ''' controls directly. Such calls must be marshalled back through Invoke or BeginInvoke, or
-    ''' Windows Forms may throw or corrupt control state.
-    ''' </summary>
     Dim trd As System.Threading.Thread
     Dim pcast As System.Threading.Thread
-    ''' <summary>
-    ''' Visual Basic array bounds are inclusive, so this holds 21 entries, indexes 0 through 20;
-    ''' index 21 throws IndexOutOfRangeException.
-    ''' </summary>
     Dim direccionweb(0 To 20) As String
     Dim archivo As String
     Dim frase As String
-    ''' <summary>
-    ''' Three entries, indexes 0 through 2.
-    ''' </summary>
     Dim phrase(0 To 2) As String
-    ''' <summary>
-    ''' Both names share the Integer type and start at 0; Dim at class level makes them Private to
-    ''' the form.
-    ''' </summary>
     Dim arranque, total As Integer
     Dim gestado As String
     Dim lineastotales, elementoActual, ElementosTotales As Integer
-    ''' <summary>
-    ''' Class-level String fields start as Nothing, not as an empty string. Comparisons with = treat
-    ''' Nothing like an empty string, but calling a member such as Length or Trim on it throws
-    ''' NullReferenceException until a value is assigned.
-    ''' </summary>
     Dim Tanterior, Tanterioreningles As String
     Dim Textoparaelclick As String
 
-    ''' <summary>
-    ''' The WithEvents fields start as Nothing, so any code added to this constructor that touches a
-    ''' control must come after InitializeComponent.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -198,18 +160,11 @@ Partial Public Class Form1
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally guarantees the base Dispose still runs if disposing the component container
-        ' throws, so the window handle is released either way.
         Try
-            ' When disposing is False the call comes from the finalizer, and other managed objects
-            ' may already be finalized, so components are only touched on an explicit Dispose. The
-            ' container can also be Nothing when no component was ever registered in it.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' The base Form releases its window handle and child controls here, so no control on
-            ' this form should be used after this point.
             MyBase.Dispose(disposing)
         End Try
     End Sub
